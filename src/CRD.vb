@@ -10,4 +10,15 @@ Public Structure CRD
     Dim Y2 As Integer
     Dim SIZE As Size
     Dim LOCATION As Point
+
+    Sub New(ByVal X As Integer, ByVal Y As Integer, ByVal WIDTH As Integer, ByVal HEIGHT As Integer)
+        Me.X = X
+        Me.Y = Y
+        Me.WIDTH = WIDTH
+        Me.HEIGHT = HEIGHT
+        X2 = X + WIDTH
+        Y2 = Y + HEIGHT
+        SIZE = New Size(WIDTH, HEIGHT)
+        LOCATION = New Point(X, Y)
+    End Sub
 End Structure

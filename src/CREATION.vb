@@ -18,7 +18,7 @@ Public Structure CREATION
         ' This 12 pt regular font survives only when MISE_EN_PAGE falls in none of the groups
         ' below.
         Dim police As New Font("Times New Roman", 12)
-        Dim align As ContentAlignment
+        Dim align As ContentAlignment = ContentAlignment.TopLeft
         Dim fond As Color
         Dim traitTexte As Color
         Dim affichageBorder As BorderStyle
@@ -766,7 +766,7 @@ Public Structure CREATION
         Select Case CInt(LISTE)
 
 
-            Case LISTING.titre_1
+            Case LISTING.question_transversale
 
                 'Controle des titres du tableau
                 Dim LB_TITRE_A As New Label
@@ -871,7 +871,7 @@ Public Structure CREATION
                 Next
 
 
-            Case LISTING.titre_2
+            Case LISTING.percevoir
 
                 'Titre de la liste
                 Dim LB_ELEVE As New Label
@@ -930,7 +930,7 @@ Public Structure CREATION
                 Next
 
 
-            Case LISTING.titre_3
+            Case LISTING.produire
 
                 'Titre de la liste
                 Dim LB_ELEVE As New Label
@@ -985,7 +985,7 @@ Public Structure CREATION
                 Next
 
 
-            Case LISTING.titre_4
+            Case LISTING.voix_competence
 
                 'Titre de la liste
                 Dim LB_ELEVE As New Label
@@ -1040,7 +1040,7 @@ Public Structure CREATION
 
                 Next
 
-            Case LISTING.titre_5
+            Case LISTING.styles_competence
 
                 'Titre de la liste et des regroupements
                 Dim LB_ELEVE As New Label
@@ -1109,7 +1109,7 @@ Public Structure CREATION
 
                 Next
 
-            Case LISTING.diagramme
+            Case LISTING.domaines
 
                 Dim COORD_DIAG As New CRD
                 Dim LB_POSITION() As String = {"Domaine du" + vbNewLine + "timbre et de l'espace", "Domaine de" + vbNewLine + "la dynamique", "Domaine du" + vbNewLine + "temps et du rythme", "Domaine du" + vbNewLine + "sucessif et du simultané", "Domaine de la" + vbNewLine + "forme"}
@@ -1607,7 +1607,7 @@ Public Structure CREATION
 
                 Next
 
-            Case LISTING.titre_6
+            Case LISTING.culture
 
                 'Titre de la liste
                 Dim LB_ELEVE As New Label
@@ -1662,7 +1662,7 @@ Public Structure CREATION
 
                 Next
 
-            Case LISTING.Questionnaire_1
+            Case LISTING.socle
 
                 Dim LB_TITRE_A As New Label
                 Dim LB_TITRE_B As New Label
@@ -1713,7 +1713,7 @@ Public Structure CREATION
                 Next
 
 
-            Case LISTING.Questionnaire_2
+            Case LISTING.b2i
 
                 Dim LB_TITRE_A As New Label
                 Dim LB_TITRE_B As New Label

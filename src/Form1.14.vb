@@ -73,6 +73,44 @@ Partial Public Class Form1
     End Sub
     '==========================================================
 
+    ' Each edit is stored by DATABASE; these handlers are added after the display handlers, so
+    ' they run after them.
+    Private Sub INIT_INTERACTIONS_DATA()
+
+        For Each OBJ As TextBox In New TextBox() {PNL_05_TBX01, PNL_07_TBX01, PNL_07_TBX02, PNL_07_TBX03, PNL_08_TBX01, PNL_08_TBX02}
+            AddHandler OBJ.TextChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        Next
+        For Each OBJ As ComboBox In New ComboBox() {PNL_05_CBX01, PNL_05_CBX02, PNL_05_CBX03, PNL_05_CBX04, PNL_05_CBX05, PNL_05_CBX06, PNL_05_CBX07, PNL_05_CBX08, PNL_05_CBX09, PNL_05_CBX10, PNL_05_CBX11, PNL_05_CBX12, PNL_06_CBX01, PNL_06_CBX02, PNL_07_CBX01, PNL_08_CBX02, PNL_08_CBX03, PNL_08_CBX04, PNL_08_CBX05, PNL_08_CBX06}
+            AddHandler OBJ.SelectedIndexChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        Next
+        Dim LISTES As New List(Of Object) From {PNL_06_VOC1, PNL_07_LST1, PNL_07_LST2}
+        For NIVEAU As Integer = 0 To 2
+            LISTES.AddRange(CIBLAGE.ID_to_PNL_DOM_TABLEAU(NIVEAU))
+        Next
+        For Each OBJ As ListBox In LISTES
+            If OBJ IsNot Nothing Then AddHandler OBJ.SelectedIndexChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        Next
+        For Each OBJ As CheckBox In New CheckBox() {PNL_07_CHK01, PNL_07_CHK02, PNL_07_CHK03, PNL_07_CHK04, PNL_07_CHK05, PNL_07_CHK06, PNL_07_CHK07, PNL_07_CHK08, PNL_07_CHK09, PNL_07_CHK10, PNL_07_CHK11, PNL_07_CHK12}
+            AddHandler OBJ.CheckedChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        Next
+        AddHandler PNL_07_RDBT1.CheckedChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        AddHandler PNL_07_RDBT2.CheckedChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        For Each OBJ As NumericUpDown In New NumericUpDown() {PNL_07_NUM1, PNL_07_NUM2, PNL_07_NUM3, PNL_09_NUM1}
+            AddHandler OBJ.ValueChanged, AddressOf DATABASE._DATA_SEQUENCE_MODIF
+        Next
+
+        AddHandler PNL_09_CBX1.SelectedIndexChanged, AddressOf DATABASE._DATA_SEANCE_MODIF
+        For Each OBJ As TextBox In New TextBox() {PNL_09_TBX0, PNL_09_TBX01, PNL_09_TBX02, PNL_09_TBX03, PNL_09_TBX04, PNL_09_TBX05}
+            AddHandler OBJ.TextChanged, AddressOf DATABASE._DATA_SEANCE_MODIF
+        Next
+        For Each OBJ As CheckBox In New CheckBox() {PNL_09_CHK1, PNL_09_CHK2, PNL_09_CHK3, PNL_09_CHK4}
+            AddHandler OBJ.CheckedChanged, AddressOf DATABASE._DATA_SEANCE_MODIF
+        Next
+        AddHandler PNL_09_BT_UP.Click, AddressOf DATABASE._DATA_SEANCE_MODIF
+        AddHandler PNL_09_BT_DOWN.Click, AddressOf DATABASE._DATA_SEANCE_MODIF
+
+    End Sub
+
     '=======================> Parcours <=======================
     Private Sub PARCOURS_NEW() Handles CréerUnParcoursToolStripMenuItem.Click
 

@@ -18,87 +18,87 @@ Partial Public Class Form1
     '   *****************************************************
     '   *** ALL GENERIC T_DATA VARIABLES + SHARED VARIABLES
     '   *****************************************************
-    Dim DATA_SEQUENCE(23, 48) As Object
+    Public DATA_SEQUENCE(23, 48) As Object
     ''' <summary>
     ''' These are upper bounds, not lengths: 24 by 6 by 12, or 1728 Object slots. Every slot is
     ''' Nothing until written, so a read before a write returns Nothing, not zero or an empty
     ''' string. The first dimension, 0 to 23, is the same as in DATA_SEQUENCE, which is 24 by 49, or
-    ''' 1176 slots, so one index from 0 to 23 fits both. Dim at class level makes both arrays
-    ''' private to Form1.
+    ''' 1176 slots, so one index from 0 to 23 fits both. Both are public, so the structures
+    ''' reach them through Form1.
     ''' </summary>
-    Dim DATA_SEANCE(23, 5, 11) As Object
+    Public DATA_SEANCE(23, 5, 11) As Object
     ''' <summary>
     ''' Starts as an empty string rather than Nothing, so comparisons, Len and concatenation work on
     ''' it before any name has been stored.
     ''' </summary>
-    Dim FILENAME As String = ""
+    Public FILENAME As String = ""
     ''' <summary>
-    ''' Starts False for each new Form1. As a private instance field it is not shared between two
+    ''' Starts False for each new Form1. As an instance field it is not shared between two
     ''' open forms.
     ''' </summary>
-    Dim CONFIRMATION As Boolean = False
+    Public CONFIRMATION As Boolean = False
     '   *****************************************************
-    Dim TAB_STATS(16, 21, 4) As Windows.Forms.Label
+    Public TAB_STATS(16, 21, 4) As Windows.Forms.Label
     '   *** variables required for statistics
     '   *****************************************************
     '   *** PAGE - INTERDOMAINES
     '   *****************************************************
     '   *** INTERDOMAIN CALL VARIABLES
-    Dim question_transversale(12) As String
+    Public question_transversale(12) As String
     '   *****************************************************
-    Dim percevoir(13) As String
+    Public percevoir(13) As String
     '   *****************************************************
-    Dim culture(7) As String
+    Public culture(7) As String
     '   *****************************************************
-    Dim produire(10) As String
+    Public produire(10) As String
     '   *****************************************************
-    Dim voix_competence(21) As String
+    Public voix_competence(21) As String
     '   *****************************************************
-    Dim voix_capacite(12) As String
+    Public voix_capacite(12) As String
     '   *****************************************************
-    Dim styles_competence(18) As String
+    Public styles_competence(18) As String
     '   *****************************************************
-    Dim styles_vocable(24) As String
+    Public styles_vocable(24) As String
     '   *****************************************************
-    Dim domaines(5) As String
+    Public domaines(5) As String
     '   *****************************************************
-    Dim projet_musical(11) As String
+    Public projet_musical(11) As String
     '   *****************************************************
-    Dim continent(4) As String
+    Public continent(4) As String
     '   *****************************************************
-    Dim aire_d_influence(23) As String
+    Public aire_d_influence(23) As String
     '   *****************************************************
-    Dim periode_esthetique(6) As String
+    Public periode_esthetique(6) As String
     '   *****************************************************
-    Dim socle(26) As String
+    Public socle(26) As String
     '   *****************************************************
-    Dim b2i(29) As String
+    Public b2i(29) As String
     '   *****************************************************
-    Dim hda(18) As String
+    Public hda(18) As String
     '   *****************************************************
     '   *** PAGE - DISCIPLINARY
     '   *****************************************************
     '   *** DOMAIN CALL VARIABLES
-    Dim domaine_1_A(6), domaine_1_B(5), domaine_1_C(2) As String
+    Public domaine_1_A(6), domaine_1_B(5), domaine_1_C(2) As String
     ''' <summary>
     ''' When several arrays share one Dim line, the closing As String applies to every name on it.
     ''' Each number is an upper bound, so domaine_2_A holds 10 strings and domaine_2_B holds 7.
     ''' </summary>
-    Dim domaine_2_A(9), domaine_2_B(6) As String
+    Public domaine_2_A(9), domaine_2_B(6) As String
     ''' <summary>
     ''' Upper bounds 9, 6 and 2 give 10, 7 and 3 strings.
     ''' </summary>
-    Dim domaine_3_A(9), domaine_3_B(6), domaine_3_C(2) As String
+    Public domaine_3_A(9), domaine_3_B(6), domaine_3_C(2) As String
     ''' <summary>
     ''' Upper bounds 5, 6 and 5 give 6, 7 and 6 strings.
     ''' </summary>
-    Dim domaine_4_A(5), domaine_4_B(6), domaine_4_C(5) As String
+    Public domaine_4_A(5), domaine_4_B(6), domaine_4_C(5) As String
     ''' <summary>
     ''' Upper bounds 3, 9 and 4 give 4, 10 and 5 strings.
     ''' </summary>
-    Dim domaine_5_A(3), domaine_5_B(9), domaine_5_C(4) As String
+    Public domaine_5_A(3), domaine_5_B(9), domaine_5_C(4) As String
     '   *** DISTRICT CALL VARIABLES
-    Dim domaine_1_vocable(18), domaine_2_vocable(16), domaine_3_vocable(16), domaine_4_vocable(23), domaine_5_vocable(18) As String
+    Public domaine_1_vocable(18), domaine_2_vocable(16), domaine_3_vocable(16), domaine_4_vocable(23), domaine_5_vocable(18) As String
     '   *****************************************************
 
     '   *** Divided timeline panels / detailed for a better organization:

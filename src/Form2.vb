@@ -541,6 +541,9 @@ Public Class Form2
         CREATION.CHECKBOX(CHK12, GRP3, "", New CRD(X + 92, Y + 180, 20, 20), PAGINATION.CHECKBOX_CENTER_LEFT)
     End Sub
 
+    Private Sub Form2_Load(sender As Object, e As EventArgs)
+    End Sub
+
     Private Sub FORMCLOSE(sender As Object, e As EventArgs)
         Me.Close()
     End Sub

@@ -4,6 +4,16 @@ Public Structure INTERACT
     Private CIBLAGE As CIBLAGE
     Private DATABASE As DATABASE
 
+    Public Sub _00_LABEL(ByVal OBJ As Label)
+        AddHandler (OBJ.MouseHover), AddressOf AFFICHAGE._LABEL_MOUSEHOVER
+        AddHandler (OBJ.MouseLeave), AddressOf AFFICHAGE._LABEL_MOUSELEAVE
+        AddHandler (OBJ.MouseClick), AddressOf AFFICHAGE._LABEL_MOUSECLICK
+    End Sub
+
+    Public Sub _01_FEUILLET(ByVal OBJ As Label)
+        AddHandler (OBJ.MouseClick), AddressOf AFFICHAGE._FEUILLET_MOUSECLICK
+    End Sub
+
     Public Sub _01_PICTUREBOX(ByVal OBJ As PictureBox)
         AddHandler (OBJ.MouseHover), AddressOf AFFICHAGE._PICTUREBOX_MOUSEHOVER
         AddHandler (OBJ.MouseLeave), AddressOf AFFICHAGE._PICTUREBOX_MOUSELEAVE
@@ -17,6 +27,22 @@ Public Structure INTERACT
 
     Public Sub _04_SELECTION_REF_STAT(ByVal OBJ As ComboBox)
         AddHandler (OBJ.SelectedIndexChanged), AddressOf AFFICHAGE._04_SELECTION_REF_STAT
+    End Sub
+
+    Public Sub _06_AFFICHAGE_DOMAINE(ByVal OBJ As ComboBox)
+        AddHandler (OBJ.SelectedIndexChanged), AddressOf AFFICHAGE._BT_DOMAINE_SELECT
+    End Sub
+    Public Sub _06_AFFICHAGE_DOMAINE(ByVal OBJ As Button)
+        AddHandler OBJ.Click, AddressOf AFFICHAGE._BT_DOMAINE_AFF
+    End Sub
+
+    Public Sub _06_SUPPRESSION_ITEM(ByVal OBJ As PictureBox)
+        AddHandler (OBJ.MouseHover), AddressOf AFFICHAGE._PICTUREBOX_MOUSEHOVER
+        AddHandler (OBJ.MouseLeave), AddressOf AFFICHAGE._PICTUREBOX_MOUSELEAVE
+        AddHandler (OBJ.MouseClick), AddressOf _06_DELETE_ITEM
+    End Sub
+    Public Sub _06_SUPPRESSION_ITEM(ByVal OBJ As ListBox)
+        AddHandler (OBJ.SelectedIndexChanged), AddressOf _06_DELETE_ITEM
     End Sub
 
     Public Sub _06_SELECTION_ITEM(ByVal OBJ As ListBox)
@@ -128,6 +154,13 @@ Public Structure INTERACT
         AddHandler (OBJ.ValueChanged), AddressOf AFFICHAGE._NUMUPDOWN_CHANGED
     End Sub
 
+    Public Sub _07_AFFICHAGE_CHECKED(ByVal OBJ As CheckBox)
+        AddHandler (OBJ.CheckedChanged), AddressOf AFFICHAGE._CHECKBOX_STATECHANGED
+    End Sub
+    Public Sub _07_AFFICHAGE_CHECKED(ByVal OBJ As RadioButton)
+        AddHandler (OBJ.CheckedChanged), AddressOf AFFICHAGE._CHECKBOX_STATECHANGED
+    End Sub
+
     Public Sub _07_AFFICHAGE_MAP(ByVal OBJ As ListBox)
         AddHandler (OBJ.SelectedIndexChanged), AddressOf AFFICHAGE._07_AFFICHAGE_MAP
     End Sub
@@ -203,8 +236,15 @@ Public Structure INTERACT
     Public Sub _09_SELECTION_LIEU(ByVal OBJ As ComboBox)
         AddHandler (OBJ.SelectedIndexChanged), AddressOf AFFICHAGE._09_SELECTION_LIEU
     End Sub
-    Public Sub _09_SELECTION_ACTIVITE(ByVal OBJ As CheckBox)
+    Public Sub _09_SELECTION_ACTIVITES(ByVal OBJ As CheckBox)
         AddHandler (OBJ.CheckedChanged), AddressOf AFFICHAGE._09_SELECTION_ACTIVITE
+        AddHandler (OBJ.CheckedChanged), AddressOf AFFICHAGE._09_SELECTION_ORDRE_ACTIVITES
+    End Sub
+    Public Sub _09_SELECTION_ORDRE_ACTIVITES(ByVal OBJ As ListBox)
+        AddHandler (OBJ.SelectedIndexChanged), AddressOf AFFICHAGE._09_SELECTION_ORDRE_ACTIVITES
+    End Sub
+    Public Sub _09_SELECTION_ORDRE_ACTIVITES(ByVal OBJ As Button)
+        AddHandler OBJ.Click, AddressOf AFFICHAGE._09_SELECTION_ORDRE_ACTIVITES
     End Sub
     Public Sub _XX_DECOMPTE_CARACTERES(ByVal OBJ As TextBox)
         AddHandler (OBJ.TextChanged), AddressOf AFFICHAGE._DECOMPTE_CARACTR
