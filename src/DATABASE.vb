@@ -359,6 +359,8 @@ Public Structure DATABASE
         'Domaine 1
         If Form1.DATA_SEQUENCE(ID_SEQUENCE, 15).length > 0 Then
             Form1.PNL_06_LSTTEMP1.Items.AddRange(Form1.DATA_SEQUENCE(ID_SEQUENCE, 15))
+            ' An emptied list is stored as {""}; that entry is not an item of the list.
+            Form1.PNL_06_LSTTEMP1.Items.Remove("")
 
             ' Each stored entry is removed from its source list, so that list shows only entries
             ' not yet chosen. The first three characters are the key passed to
@@ -385,6 +387,8 @@ Public Structure DATABASE
         'Domaine 2
         If Form1.DATA_SEQUENCE(ID_SEQUENCE, 16).length > 0 Then
             Form1.PNL_06_LSTTEMP2.Items.AddRange(Form1.DATA_SEQUENCE(ID_SEQUENCE, 16))
+            ' An emptied list is stored as {""}; that entry is not an item of the list.
+            Form1.PNL_06_LSTTEMP2.Items.Remove("")
 
             For Each ITEM_DOM As String In Form1.PNL_06_LSTTEMP2.Items
                 If ITEM_DOM <> "" Then
@@ -407,6 +411,8 @@ Public Structure DATABASE
         'Vocabulaire
         If Form1.DATA_SEQUENCE(ID_SEQUENCE, 17).length > 0 Then
             Form1.PNL_06_LSTTEMP3.Items.AddRange(Form1.DATA_SEQUENCE(ID_SEQUENCE, 17))
+            ' An emptied list is stored as {""}; that entry is not an item of the list.
+            Form1.PNL_06_LSTTEMP3.Items.Remove("")
 
             For Each ITEM_DOM As String In Form1.PNL_06_LSTTEMP3.Items
                 If ITEM_DOM <> "" Then
@@ -444,9 +450,11 @@ Public Structure DATABASE
         Form1.PNL_07_CHK11.Checked = Form1.DATA_SEQUENCE(ID_SEQUENCE, 32)
         Form1.PNL_07_CHK12.Checked = Form1.DATA_SEQUENCE(ID_SEQUENCE, 33)
 
+        ' Setting NUM2 can raise NUM3, whose handler stores it, so the end year is read first.
+        Dim annee_fin As Object = Form1.DATA_SEQUENCE(ID_SEQUENCE, 36)
         Form1.PNL_07_NUM1.Value = Form1.DATA_SEQUENCE(ID_SEQUENCE, 34)
         Form1.PNL_07_NUM2.Value = Form1.DATA_SEQUENCE(ID_SEQUENCE, 35)
-        Form1.PNL_07_NUM3.Value = Form1.DATA_SEQUENCE(ID_SEQUENCE, 36)
+        Form1.PNL_07_NUM3.Value = annee_fin
 
         Form1.PNL_07_TBX03.Text = Form1.DATA_SEQUENCE(ID_SEQUENCE, 37)
 
@@ -505,6 +513,8 @@ Public Structure DATABASE
         Form1.PNL_08_LSTTEMP1.Items.Clear()
         If Form1.DATA_SEQUENCE(ID_SEQUENCE, 40).length > 0 Then
             Form1.PNL_08_LSTTEMP1.Items.AddRange(Form1.DATA_SEQUENCE(ID_SEQUENCE, 40))
+            ' An emptied list is stored as {""}; that entry is not an item of the list.
+            Form1.PNL_08_LSTTEMP1.Items.Remove("")
 
             For Each ITEM_DOM As String In Form1.PNL_08_LSTTEMP1.Items
                 If ITEM_DOM <> "" Then

@@ -418,6 +418,7 @@ Partial Public Class Form3
         '--------------------------------------------------------------------------------------------------------
         'GRP_3_LB
         If Form1.DATA_SEQUENCE(ID_SEQUENCE, 26) = True Then              '---' MUSIQUE DU MONDE
+            TEXTE = ""
             Dim TER() As String
             ' Field 39 holds region codes separated by "¤". Without a separator the whole value is
             ' one code. Split always returns at least one element, so emptiness is judged on
