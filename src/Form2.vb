@@ -117,9 +117,6 @@ Public Class Form2
         GRP4.Visible = False
         GRP5.Visible = False
 
-        BT_PRINT.Enabled = True
-        BT_PRINT.BackColor = Color.WhiteSmoke
-
         ' The loop variable i is the same variable as I, since Visual Basic names ignore case.
         For i = 0 To System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count - 1
             CBX1.Items.Add(System.Drawing.Printing.PrinterSettings.InstalledPrinters.Item(i).ToString)
@@ -205,6 +202,10 @@ Public Class Form2
         CHK65.Checked = false        
         CHK66.Checked = false        
         CHK67.Checked = false
+
+        ' Enabled after the clearing, which runs VERIF_SELECTION and can disable it.
+        BT_PRINT.Enabled = True
+        BT_PRINT.BackColor = Color.WhiteSmoke
     End Sub
 
     ''' <summary>
@@ -541,7 +542,54 @@ Public Class Form2
         CREATION.CHECKBOX(CHK12, GRP3, "", New CRD(X + 92, Y + 180, 20, 20), PAGINATION.CHECKBOX_CENTER_LEFT)
     End Sub
 
+    ''' <summary>
+    ''' Places the fields on the first showing only: the top band (print everything or choose the
+    ''' pages, printer, buttons) and, below it, the page choice shown with RD02.
+    ''' </summary>
     Private Sub Form2_Load(sender As Object, e As EventArgs)
+        If GRP1.Parent IsNot Nothing Then Exit Sub
+
+        CREATION.GROUPBOX(GRP1, Me, New CRD(6, 4, 776, 90), "Impression")
+        CREATION.RADIOBT(RD01, GRP1, New CRD(12, 22, 270, 24), "Imprimer l'ensemble du parcours")
+        CREATION.RADIOBT(RD02, GRP1, New CRD(12, 54, 270, 24), "Choisir les pages à imprimer")
+        CREATION.LABEL(New Label, GRP1, "Imprimante :", PAGINATION.SMALL, New CRD(300, 22, 270, 20))
+        CREATION.COMBO(CBX1, GRP1, New CRD(300, 52, 270, 24))
+        CREATION.BOUTON(BT_PRINT, GRP1, "Imprimer", New CRD(590, 18, 170, 30))
+        CREATION.BOUTON(BT_CANCEL, GRP1, "Annuler", New CRD(590, 52, 170, 30))
+
+        CREATION.GROUPBOX(GRP3, Me, New CRD(6, 100, 776, 236), "Pages des séquences et des séances")
+        For ANNEE As Integer = 0 To 3
+            CONSTRUCTION_ELEMENTS_SEQUENCE(30 + ANNEE * 190, 20, ANNEE)
+        Next
+
+        CREATION.GROUPBOX(GRP4, Me, New CRD(6, 342, 250, 236), "Parcours")
+        CREATION.CHECKBOX(CHK01, GRP4, "Parcours annuel", New CRD(12, 30, 230, 24))
+        CREATION.CHECKBOX(CHK02, GRP4, "Diversité des projets musicaux", New CRD(12, 60, 230, 24))
+        CREATION.CHECKBOX(CHK03, GRP4, "Diversité des oeuvres étudiées", New CRD(12, 90, 230, 24))
+
+        ' The sixteen statistics, in the order of PNL_04_CBX1's items 1 to 16.
+        CREATION.GROUPBOX(GRP5, Me, New CRD(262, 342, 520, 236), "Répartition des différents items")
+        For ITEM As Integer = 1 To 16
+            CREATION.CHECKBOX(CallByName(Me, "CHK" & (ITEM + 3).ToString("00"), CallType.Get), GRP5, Form1.PNL_04_CBX1.Items(ITEM).ToString, New CRD(8 + ((ITEM - 1) \ 8) * 255, 18 + ((ITEM - 1) Mod 8) * 26, 250, 24))
+        Next
+
+        INTERACTION_RADIOBUTTON(RD01)
+        INTERACTION_RADIOBUTTON(RD02)
+        For ITEM As Integer = 1 To 67
+            INTERACTION_CHECKBOX(CallByName(Me, "CHK" & ITEM.ToString("00"), CallType.Get))
+        Next
+        AddHandler BT_CANCEL.Click, AddressOf FORMCLOSE
+        AddHandler BT_PRINT.Click, AddressOf IMPRIMER
+    End Sub
+
+    ''' <summary>
+    ''' Prints everything (RD01) or the ticked pages (RD02) on the chosen printer, then closes.
+    ''' </summary>
+    Private Sub IMPRIMER(sender As Object, e As EventArgs)
+        IMPRIMANTE_CIBLE = CBX1.SelectedIndex
+        If IMPRIMANTE_CIBLE > -1 Then PRINT_DOC.PrinterSettings.PrinterName = CBX1.Items(IMPRIMANTE_CIBLE).ToString
+        IMPRESSION.IMPRIMER(PRINT_DOC, RD02.Checked)
+        Me.Close()
     End Sub
 
     Private Sub FORMCLOSE(sender As Object, e As EventArgs)

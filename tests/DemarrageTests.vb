@@ -3,8 +3,7 @@ Public Class DemarrageTests
     <Fact>
     Public Sub Creer_un_parcours_montre_les_24_feuillets_et_le_bandeau()
         Ui.Run(Sub()
-                   Dim f = Ui.Principal()
-                   f.CréerUnParcoursToolStripMenuItem.PerformClick()
+                   Dim f = Ui.NouveauParcours()
                    Assert.True(f.PNL_00.Visible And f.PNL_01.Visible)
                    Assert.Equal(24, Enumerable.Range(0, 24).Count(Function(i) New EMC.CIBLAGE().ID_to_FEUILLET(i) IsNot Nothing))
                    Assert.Equal("", f.DATA_SEQUENCE(23, 0))

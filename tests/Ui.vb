@@ -9,7 +9,6 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private Hote As Control
-    Private ReadOnly Fermes As New Collections.Generic.List(Of Form)
 
     Public Sub Run(ByVal action As Action)
         If Hote Is Nothing Then
@@ -46,8 +45,8 @@ Public Module Ui
     ''' <summary>The main window with a new, empty course (Fichier > Créer un parcours).</summary>
     Public Function NouveauParcours() As EMC.Form1
         Dim f = Principal()
-        f.CONFIRMATION = False
-        f.CréerUnParcoursToolStripMenuItem.PerformClick()
+        ' A previous test may leave changes: the "not saved" question is answered No.
+        AvecDialogue(Sub() f.CréerUnParcoursToolStripMenuItem.PerformClick(), Sub(d) Return, DialogResult.No)
         Return f
     End Function
 
@@ -64,20 +63,35 @@ Public Module Ui
 
     ''' <summary>Runs action; the first dialog it opens is handed to reponse, then closed.</summary>
     Public Sub AvecDialogue(ByVal action As Action, ByVal reponse As Action(Of Form), Optional ByVal resultat As DialogResult = DialogResult.Cancel)
-        Dim minuteur As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler minuteur.Tick, Sub()
-                                      For Each f As Form In Application.OpenForms
-                                          If Not f.IsDisposed AndAlso f.Modal AndAlso f.Visible AndAlso Not Fermes.Contains(f) Then
-                                              Fermes.Add(f)
-                                              minuteur.Stop()
-                                              reponse(f)
-                                              f.DialogResult = resultat
-                                              Return
-                                          End If
-                                      Next
-                                  End Sub
-        minuteur.Start()
+        Dim erreur As Exception = Nothing
+        Dim fini As Boolean = False
+        Dim reponseAuDialogue As Action = Sub()
+                                              If fini Then Return
+                                              For Each f As Form In Application.OpenForms
+                                                  If Not f.IsDisposed AndAlso f.Modal AndAlso f.Visible Then
+                                                      fini = True
+                                                      Try
+                                                          reponse(f)
+                                                      Catch ex As Exception
+                                                          erreur = ex
+                                                      End Try
+                                                      If f.Visible Then f.DialogResult = resultat
+                                                      Return
+                                                  End If
+                                              Next
+                                          End Sub
+        ' A watcher thread asks the UI thread, through its message queue, to look for the dialog.
+        Dim veille As New Thread(Sub()
+                                     While Not fini
+                                         Thread.Sleep(100)
+                                         If Not fini Then Hote.BeginInvoke(reponseAuDialogue)
+                                     End While
+                                 End Sub)
+        veille.IsBackground = True
+        veille.Start()
         action()
-        minuteur.Stop()
+        fini = True
+        veille.Join()
+        If erreur IsNot Nothing Then Throw New Exception(erreur.ToString(), erreur)
     End Sub
 End Module
