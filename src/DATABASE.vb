@@ -216,9 +216,9 @@ Public Structure DATABASE
 
             'VOCABULAIRE
             If erase_test = True Then
-                ' When either domain list ended up empty, vocabulary slot 17 becomes "" (not an
-                ' array), which _DATA_WRITE records with a count of 0.
-                Form1.DATA_SEQUENCE(ID_SEQUENCE, 17) = ""
+                ' When either domain list ended up empty, slot 17 takes the vocabulary that the
+                ' screen kept in PNL_06_LSTTEMP3, as PNL_06_VOC1's own handler stores it.
+                Form1.DATA_SEQUENCE(ID_SEQUENCE, 17) = CIBLAGE.OBJET_to_VAR(Form1.PNL_06_VOC1)(0)
             End If
 
             '################################ PANEL 08 #######################################

@@ -569,10 +569,8 @@ Partial Public Class Form3
     Private Function FORMAT_STRING(ByVal OBJ As Label, ByVal TXT As String, ByVal LOC_Y As Integer, Optional ByVal ALIGNE As ContentAlignment = ContentAlignment.TopLeft)
         ' Reading OBJ.Handle creates the label's window handle if it does not exist yet.
         Dim GR As System.Drawing.Graphics = System.Drawing.Graphics.FromHwnd(OBJ.Handle)
-        ' Height is measured with a fixed Times New Roman 10.5, not with OBJ.Font, and wrapped at
-        ' the label's current width. L_01, set to 12 bold at load, still gets the height of this
-        ' font.
-        Dim HT As Single = GR.MeasureString(TXT, New Font("Times New Roman", 10.5, FontStyle.Regular), OBJ.Width).Height
+        ' Height is measured with the label's own font, wrapped at the label's current width.
+        Dim HT As Single = GR.MeasureString(TXT, OBJ.Font, OBJ.Width).Height
         OBJ.Location = New Point(OBJ.Location.X, LOC_Y)
         OBJ.Size = New Size(OBJ.Width, (HT))
         OBJ.Text = TXT : OBJ.TextAlign = ALIGNE

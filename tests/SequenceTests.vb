@@ -103,6 +103,7 @@ Public Class SequenceTests
         Ui.Run(Sub()
                    Dim f = Ui.NouveauParcours()
                    f.DATA_SEQUENCE(5, 0) = "Pourquoi chanter ?"
+                   f.DATA_SEQUENCE(5, 1) = 2
                    f.DATA_SEQUENCE(5, 19) = "Boléro"
                    Ui.Clic(New EMC.CIBLAGE().ID_to_FEUILLET_LB(5))
                    Ui.Clic(f.PNL_01_MENU_BT3)
@@ -110,6 +111,11 @@ Public Class SequenceTests
                    Assert.True(vue.Visible)
                    Assert.Equal("Pourquoi chanter ?", vue.L_01.Text)
                    Assert.Equal("Boléro", vue.L_13.Text)
+                   ' Each label is as tall as its own font needs: a title, a bold line, two lines.
+                   Dim tient = Function(l As Label) l.Height >= TextRenderer.MeasureText(l.Text, l.Font, New Size(l.Width, 0), TextFormatFlags.WordBreak).Height
+                   Assert.True(tient(vue.T_00))
+                   Assert.True(tient(vue.L_01))
+                   Assert.True(tient(vue.L_02))
                    vue.Close()
                End Sub)
     End Sub
@@ -145,6 +151,24 @@ Public Class SequenceTests
                    Assert.Equal(0, f.PNL_06_LSTTEMP3.Items.Count)
                    f.PNL_DOM_1AV.SelectedIndex = 0
                    Assert.Equal(1, f.PNL_06_VOC1.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub La_gomme_garde_le_vocabulaire_d_un_domaine_encore_choisi()
+        Ui.Run(Sub()
+                   Dim f = Ui.NouveauParcours()
+                   Ui.OuvrirSequence(f, 13)
+                   f.PNL_06_CBX01.SelectedIndex = 1
+                   f.PNL_DOM_1A1.SelectedIndex = 0
+                   f.PNL_DOM_1A1.SelectedIndex = 0
+                   f.PNL_DOM_1AV.SelectedIndex = 0
+                   Dim mot As String = f.PNL_06_LSTTEMP3.Items(0)
+                   Ui.Clic(f.PNL_06_DEL1)
+                   Assert.Equal({mot}, CType(f.DATA_SEQUENCE(13, 17), String()))
+                   ' Once the domain has no item left, its words go back to their list.
+                   Ui.Clic(f.PNL_06_DEL1)
+                   Assert.Equal({""}, CType(f.DATA_SEQUENCE(13, 17), String()))
                End Sub)
     End Sub
 
