@@ -255,12 +255,7 @@ Partial Public Structure IMPRESSION
             Case MEP.DOMAINES
                 y = RUBRIQUE("AUTRES DOMAINES", y, e)
                 For i As Integer = 0 To 1
-                    If REMPLIE(E_(i)) Then
-                        y = LIGNE(Form1.domaines(" ABCDE".IndexOf(E_(i)(0).Substring(1, 1))), y, 80, e, 0)
-                        For Each Skill As String In E_(i)
-                            y = LIGNE("- " + Skill.Substring(4), y, 80, e) + 10
-                        Next
-                    End If
+                    If REMPLIE(E_(i)) Then y = ITEMS_PAR_DOMAINE(E_(i), y, e)
                 Next
                 If REMPLIE(E_(2)) Then
                     y = LIGNE("Vocabulaire de référence", y, 80, e, 0)
@@ -331,14 +326,7 @@ Partial Public Structure IMPRESSION
                 y = y + Math.Max(204, CInt(H))
             Case MEP.DOMAINES_ASSOC
                 y = RUBRIQUE("DOMAINES ASSOCIES", y, e)
-                If REMPLIE(E_) Then
-                    Dim GROUPE As String = "***"
-                    For Each Skill As String In E_
-                        Dim DOMAINE As String = Form1.domaines(" ABCDE".IndexOf(Skill.Substring(1, 1)))
-                        If DOMAINE <> GROUPE Then y = LIGNE(DOMAINE, y, 80, e, 0) : GROUPE = DOMAINE
-                        y = LIGNE("- " + Skill.Substring(4), y, 80, e) + 10
-                    Next
-                End If
+                If REMPLIE(E_) Then y = ITEMS_PAR_DOMAINE(E_, y, e)
             Case MEP.OEUVRE_COMPL
                 y = RUBRIQUE("OEUVRE COMPLEMENTAIRE", y, e)
                 y = LIGNE(E_, y, 80, e)
@@ -433,6 +421,20 @@ Partial Public Structure IMPRESSION
                 y = y + 400
         End Select
 
+        Return y
+    End Function
+
+    ''' <summary>
+    ''' Domain items, each under its domain's heading when that differs from the previous item's
+    ''' (a list of one domain gets one heading); returns the y below them.
+    ''' </summary>
+    Private Function ITEMS_PAR_DOMAINE(ByVal LISTE As Object, ByVal y As Integer, ByVal e As PrintPageEventArgs) As Integer
+        Dim GROUPE As String = "***"
+        For Each Skill As String In LISTE
+            Dim DOMAINE As String = Form1.domaines(" ABCDE".IndexOf(Skill.Substring(1, 1)))
+            If DOMAINE <> GROUPE Then y = LIGNE(DOMAINE, y, 80, e, 0) : GROUPE = DOMAINE
+            y = LIGNE("- " + Skill.Substring(4), y, 80, e) + 10
+        Next
         Return y
     End Function
 
