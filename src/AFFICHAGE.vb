@@ -468,6 +468,7 @@ Public Structure AFFICHAGE
             ' begins.
             If Form1.PNL_07_NUM3.Value < Form1.PNL_07_NUM2.Value Then
                 Form1.PNL_07_NUM3.Value = Form1.PNL_07_NUM2.Value
+                p2 = Convert.ToInt32(Form1.PNL_07_NUM3.Value - 1870)
             End If
             ' The period bar starts at 36 px while the date marker starts at 33 px. p1 = 30 and p2
             ' = 50 give X = 180 and width 36 + 239.29 − 180 + 1, rounded to 96.
@@ -692,14 +693,18 @@ Public Structure AFFICHAGE
                 emp_label.Text = "Aucune saisie" & vbCrLf & "sur cette séquence"
                 ' A new Font is built on each refresh. It keeps the current family and size and
                 ' only switches the style between italic and bold.
+                Dim ancienne_police As Font = emp_label.Font
                 emp_label.Font = New Font(emp_label.Font.FontFamily, emp_label.Font.Size, FontStyle.Italic)
+                If emp_label.Parent IsNot Nothing AndAlso ancienne_police IsNot emp_label.Parent.Font Then ancienne_police.Dispose()
             Else
                 If Form1.DATA_SEQUENCE(k, 0) <> "" Then
                     emp_label.Text = Form1.DATA_SEQUENCE(k, 0)
                 Else
                     emp_label.Text = "Séquence non nommée"
                 End If
+                Dim ancienne_police As Font = emp_label.Font
                 emp_label.Font = New Font(emp_label.Font.FontFamily, emp_label.Font.Size, FontStyle.Bold)
+                If emp_label.Parent IsNot Nothing AndAlso ancienne_police IsNot emp_label.Parent.Font Then ancienne_police.Dispose()
             End If
         Next
     End Sub
@@ -1116,6 +1121,7 @@ Public Structure AFFICHAGE
     ''' </summary>
     Public Sub _07_AFFICHAGE_MAP(ByVal sender As ListBox, ByVal e As System.EventArgs)
         Dim box As PictureBox = Form1.PNL_07_CARTE
+        Dim ancienne_image As Image = box.BackgroundImage
         Dim image_carte As Bitmap = New Bitmap(box.Width - 2, box.Height - 2) 'effacement du cache
         Dim GFX As Graphics = Graphics.FromImage(image_carte) 'détermination de la zone de modification
         GFX.CompositingQuality = Drawing2D.CompositingQuality.HighQuality 'persistance de l'image
@@ -1194,6 +1200,12 @@ Public Structure AFFICHAGE
             Next
             GFX.DrawImage(My.Resources.MAP_000, 0, 0, image_carte.Width, image_carte.Height)
             box.BackgroundImage = image_carte
+        End If
+        GFX.Dispose()
+        If box.BackgroundImage IsNot image_carte Then
+            image_carte.Dispose()
+        ElseIf ancienne_image IsNot Nothing Then
+            ancienne_image.Dispose()
         End If
     End Sub
 #End Region
