@@ -369,7 +369,7 @@ Public Structure DATABASE
             For Each ITEM_DOM As String In Form1.PNL_06_LSTTEMP1.Items
                 If ITEM_DOM <> "" Then
                     Dim CT As Object = CIBLAGE.ID_to_PNL_DOM_TABLEAU(0, ITEM_DOM.Substring(0, 3))
-                    Dim POS As Integer = 0
+                    Dim POS As Integer = -1
 
                     Dim counter5 As Object
                     For counter5 = 0 To CT(0).items.count - 1
@@ -379,7 +379,7 @@ Public Structure DATABASE
                         End If
                     Next
 
-                    CT(0).Items.RemoveAt(POS)
+                    If POS >= 0 Then CT(0).Items.RemoveAt(POS)
                 End If
             Next
         End If
@@ -393,7 +393,7 @@ Public Structure DATABASE
             For Each ITEM_DOM As String In Form1.PNL_06_LSTTEMP2.Items
                 If ITEM_DOM <> "" Then
                     Dim CT As Object = CIBLAGE.ID_to_PNL_DOM_TABLEAU(0, ITEM_DOM.Substring(0, 3))
-                    Dim POS As Integer = 0
+                    Dim POS As Integer = -1
 
                     Dim counter5 As Object
                     For counter5 = 0 To CT(0).items.count - 1
@@ -403,7 +403,7 @@ Public Structure DATABASE
                         End If
                     Next
 
-                    CT(0).Items.RemoveAt(POS)
+                    If POS >= 0 Then CT(0).Items.RemoveAt(POS)
                 End If
             Next
         End If
@@ -417,7 +417,7 @@ Public Structure DATABASE
             For Each ITEM_DOM As String In Form1.PNL_06_LSTTEMP3.Items
                 If ITEM_DOM <> "" Then
                     Dim CT As Object = CIBLAGE.ID_to_PNL_DOM_TABLEAU(0, ITEM_DOM.Substring(0, 3))
-                    Dim POS As Integer = 0
+                    Dim POS As Integer = -1
 
                     Dim counter5 As Object
                     For counter5 = 0 To CT(0).items.count - 1
@@ -427,7 +427,7 @@ Public Structure DATABASE
                         End If
                     Next
 
-                    CT(0).Items.RemoveAt(POS)
+                    If POS >= 0 Then CT(0).Items.RemoveAt(POS)
                 End If
             Next
         End If
@@ -519,7 +519,7 @@ Public Structure DATABASE
             For Each ITEM_DOM As String In Form1.PNL_08_LSTTEMP1.Items
                 If ITEM_DOM <> "" Then
                     Dim CT As Object = CIBLAGE.ID_to_PNL_DOM_TABLEAU(0, ITEM_DOM.Substring(0, 3))
-                    Dim POS As Integer = 0
+                    Dim POS As Integer = -1
 
                     Dim counter5 As Object
                     For counter5 = 0 To CT(0).items.count - 1
@@ -529,7 +529,7 @@ Public Structure DATABASE
                         End If
                     Next
 
-                    CT(0).Items.RemoveAt(POS)
+                    If POS >= 0 Then CT(0).Items.RemoveAt(POS)
                 End If
             Next
         End If
@@ -1642,13 +1642,14 @@ Public Structure DATABASE
                                 For Each el As Object In LT
                                     If el <> "" Then
                                         If el.Substring(1, 1) = SEPARATEUR Then
+                                            REPONSE_TEMP = -1
                                             For X As Integer = 0 To LST.Length - 1
                                                 If LST(X) = el.Substring(4, el.Length - 4) Then
                                                     REPONSE_TEMP = X
                                                     Exit For
                                                 End If
                                             Next
-                                            STA(DOMAINE_TEMP, REPONSE_TEMP, ID_ACTIVITE) = STA(DOMAINE_TEMP, REPONSE_TEMP, ID_ACTIVITE) + 1
+                                            If REPONSE_TEMP >= 0 Then STA(DOMAINE_TEMP, REPONSE_TEMP, ID_ACTIVITE) = STA(DOMAINE_TEMP, REPONSE_TEMP, ID_ACTIVITE) + 1
                                         End If
                                     End If
                                 Next
