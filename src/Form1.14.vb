@@ -118,10 +118,11 @@ Partial Public Class Form1
             ' Button3 is Cancel, so pressing Enter keeps the current course instead of discarding
             ' it.
             Dim CHK As DialogResult = MessageBox.Show("Vous n'avez pas enregistré le parcours, souhaitez-vous l'enregistrer avant d'en créer un nouveau ?", "Demande de confirmation", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button3)
-            ' Yes always goes through Save As, even when the course already has a file. Whatever
-            ' that dialog returns, the reset below still runs.
+            ' Yes always goes through Save As, even when the course already has a file. If that
+            ' save does not complete, the current course is kept.
             If CHK = MsgBoxResult.Yes Then
                 PARCOURS_SAVEAS()
+                If CONFIRMATION Then Exit Sub
             ElseIf CHK = MsgBoxResult.Cancel Then
                 Exit Sub
             End If
@@ -161,12 +162,13 @@ Partial Public Class Form1
 
             If CHK = MsgBoxResult.Yes Then
                 PARCOURS_SAVEAS()
+                If CONFIRMATION Then Exit Sub
             ElseIf CHK = MsgBoxResult.Cancel Then
                 Exit Sub
             End If
         End If
 
-        FILEDIALOG_OPEN.InitialDirectory = FILENAME
+        FILEDIALOG_OPEN.InitialDirectory = If(System.IO.File.Exists(FILENAME), System.IO.Path.GetDirectoryName(FILENAME), FILENAME)
 
         Dim CHK2 As DialogResult = FILEDIALOG_OPEN.ShowDialog
 
@@ -230,13 +232,11 @@ Partial Public Class Form1
             CONFIRMATION = False
         End If
 
-        CONFIRMATION = False
-
     End Sub
 
     Private Sub PARCOURS_SAVEAS() Handles EnregistrerUnParcoursSousToolStripMenuItem.Click
 
-        FILEDIALOG_SAVE.InitialDirectory = FILENAME
+        FILEDIALOG_SAVE.InitialDirectory = If(System.IO.File.Exists(FILENAME), System.IO.Path.GetDirectoryName(FILENAME), FILENAME)
 
         Dim CDR As DialogResult
 
@@ -270,6 +270,7 @@ Partial Public Class Form1
 
             If CHK = MsgBoxResult.Yes Then
                 PARCOURS_SAVEAS()
+                If CONFIRMATION Then Exit Sub
             ElseIf CHK = MsgBoxResult.Cancel Then
                 Exit Sub
             End If

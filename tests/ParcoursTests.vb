@@ -88,6 +88,13 @@ Public Class ParcoursTests
                    Ui.AvecDialogue(Sub() f.FermerToolStripMenuItem.PerformClick(), Sub(d) question = d.Text, DialogResult.Cancel)
                    Assert.Equal("Demande de confirmation", question)
                    Assert.True(f.PNL_01.Visible)
+                   ' Yes, then Save As cancelled: the course stays, still unsaved, on Close as on New.
+                   f.DATA_SEQUENCE(0, 0) = "Comment la voix raconte"
+                   Ui.AvecDialogue(Sub() f.FermerToolStripMenuItem.PerformClick(), Sub(d) Return, DialogResult.Yes, DialogResult.Cancel)
+                   Assert.True(f.PNL_01.Visible)
+                   Assert.True(f.CONFIRMATION)
+                   Ui.AvecDialogue(Sub() f.CréerUnParcoursToolStripMenuItem.PerformClick(), Sub(d) Return, DialogResult.Yes, DialogResult.Cancel)
+                   Assert.Equal("Comment la voix raconte", f.DATA_SEQUENCE(0, 0))
                    Ui.AvecDialogue(Sub() f.FermerToolStripMenuItem.PerformClick(), Sub(d) Return, DialogResult.No)
                    Assert.False(f.PNL_01.Visible)
                    Assert.False(f.CONFIRMATION)

@@ -61,21 +61,27 @@ Public Module Ui
         Clic(f.PNL_01_MENU_BT1)
     End Sub
 
-    ''' <summary>Runs action; the first dialog it opens is handed to reponse, then closed.</summary>
-    Public Sub AvecDialogue(ByVal action As Action, ByVal reponse As Action(Of Form), Optional ByVal resultat As DialogResult = DialogResult.Cancel)
+    ''' <summary>
+    ''' Runs action; each dialog it opens in turn is handed to reponse, then closed with the next of
+    ''' resultats (Cancel when none is given).
+    ''' </summary>
+    Public Sub AvecDialogue(ByVal action As Action, ByVal reponse As Action(Of Form), ByVal ParamArray resultats() As DialogResult)
+        If resultats.Length = 0 Then resultats = {DialogResult.Cancel}
         Dim erreur As Exception = Nothing
         Dim fini As Boolean = False
+        Dim repondus As New List(Of Form)
         Dim reponseAuDialogue As Action = Sub()
                                               If fini Then Return
                                               For Each f As Form In Application.OpenForms
-                                                  If Not f.IsDisposed AndAlso f.Modal AndAlso f.Visible Then
-                                                      fini = True
+                                                  If Not f.IsDisposed AndAlso f.Modal AndAlso f.Visible AndAlso Not repondus.Contains(f) Then
+                                                      repondus.Add(f)
+                                                      fini = repondus.Count = resultats.Length
                                                       Try
                                                           reponse(f)
                                                       Catch ex As Exception
                                                           erreur = ex
                                                       End Try
-                                                      If f.Visible Then f.DialogResult = resultat
+                                                      If f.Visible Then f.DialogResult = resultats(repondus.Count - 1)
                                                       Return
                                                   End If
                                               Next
