@@ -187,7 +187,7 @@ Partial Public Class Form1
                     NOM_CATE = "Romantique"
                 Case 6
                     IMAGE_CATE = My.Resources.CHR7
-                    NOM_CATE = "XXe et XXe"
+                    NOM_CATE = "XXe et XXIe"
                 ' Group 7 has no period name, because it sits under the "Autre" title rather than
                 ' the western-music one.
                 Case 7
