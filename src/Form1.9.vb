@@ -296,6 +296,7 @@ Partial Public Class Form1
         grp1.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         ' DrawImage stretches MAP_000 to the bitmap size, whatever its own dimensions.
         grp1.DrawImage(My.Resources.MAP_000, 0, 0, bmp.Width, bmp.Height)
+        grp1.Dispose()
         PNL_07_CARTE.BackgroundImage = bmp
 
         INTERACT._07_AFFICHAGE_CHECKED(PNL_07_CHK03)
