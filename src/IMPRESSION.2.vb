@@ -97,7 +97,7 @@ Partial Public Structure IMPRESSION
 
                     Dim LISTE1 As Array = BLOC.ELEMENT(0)
 
-                    If LISTE1.Length > 0 And LISTE1(0) <> "" Then
+                    If LISTE1.Length > 0 AndAlso LISTE1(0) <> "" Then
 
 
                         ' The second character of the first entry picks the domain heading: A to E
@@ -146,7 +146,7 @@ Partial Public Structure IMPRESSION
                     ' DOMAINE value the first list left behind.
                     Dim LISTE2 As Array = BLOC.ELEMENT(1)
 
-                    If LISTE2.Length > 0 And LISTE2(0) <> "" Then
+                    If LISTE2.Length > 0 AndAlso LISTE2(0) <> "" Then
 
 
                         Select Case LISTE2(0).ToString.Substring(1, 1)
@@ -185,7 +185,7 @@ Partial Public Structure IMPRESSION
 
                     Dim LISTE3 As Array = BLOC.ELEMENT(2)
 
-                    If LISTE3.Length > 0 And LISTE3(0) <> "" Then
+                    If LISTE3.Length > 0 AndAlso LISTE3(0) <> "" Then
 
                         ' The vocabulary block gets a single fixed heading, not a domain name.
                         DOMAINE = "Vocabulaire de référence"
@@ -379,7 +379,7 @@ Partial Public Structure IMPRESSION
 
                     ' Entries must be at least 4 characters long, for the same reason as in the
                     ' skill lists above.
-                    If DOMAINES_ASSOCIES.Length > 0 And DOMAINES_ASSOCIES(0) <> "" Then
+                    If DOMAINES_ASSOCIES.Length > 0 AndAlso DOMAINES_ASSOCIES(0) <> "" Then
 
                         For Each Skill As String In DOMAINES_ASSOCIES
 
