@@ -176,7 +176,7 @@ Partial Public Structure IMPRESSION
 
             ' The flag is cleared and COUNT is not advanced. The same entry is therefore printed
             ' normally at the top of the next page, not broken again.
-            If saut_de_page Then
+            If saut_de_page AndAlso y > e.MarginBounds.Top Then
                 TAB_TRANSFERT(COUNT).SAUT_PAGE = False
                 y = e.MarginBounds.Top
                 Exit For
@@ -191,7 +191,7 @@ Partial Public Structure IMPRESSION
                     H_BLOC = HAUTEUR_BLOC(TAB_TRANSFERT(COUNT), e)
             End Select
 
-            If y + H_BLOC < e.MarginBounds.Height Then
+            If y + H_BLOC < e.MarginBounds.Bottom Then
                 y = GRAVURE_BLOC(TAB_TRANSFERT(COUNT), y, e)
                 COUNT = COUNT + 1
             Else
