@@ -25,11 +25,10 @@ Partial Public Structure IMPRESSION
     End Sub
 
     ''' <summary>
-    ''' Adds one entry at LG and returns the next free index. A page break is never put on the
-    ''' first entry of a job, so the job does not open on a blank page.
+    ''' Adds one entry at LG and returns the next free index.
     ''' </summary>
     Private Function AJOUT(ByVal LG As Integer, ByVal PAGINATION As MEP, ByVal ELEMENT As Object, Optional ByVal SAUT_PAGE As Boolean = False)
-        TAB_TRANSFERT(LG) = New TRANSMISSION(PAGINATION, ELEMENT, SAUT_PAGE And LG > 0, False, False)
+        TAB_TRANSFERT(LG) = New TRANSMISSION(PAGINATION, ELEMENT, SAUT_PAGE, False, False)
         Return LG + 1
     End Function
 
@@ -310,10 +309,10 @@ Partial Public Structure IMPRESSION
                 For Each CODE As String In E_(1).ToString.Split("¤"c)
                     If CODE <> "" Then
                         If CONTINENTS Then
-                            LISTE = LISTE + Form1.continent(CInt(CODE)).ToString + vbCrLf
+                            LISTE = LISTE + Form1.continent(CInt(CODE)) + vbCrLf
                             G.DrawImage(My.Resources.ResourceManager.GetObject("MAP_0" & (CInt(CODE) + 1).ToString & "0"), CARTE)
                         Else
-                            LISTE = LISTE + Form1.aire_d_influence(CInt(CODE)).ToString + vbCrLf
+                            LISTE = LISTE + Form1.aire_d_influence(CInt(CODE)) + vbCrLf
                             G.DrawImage(My.Resources.ResourceManager.GetObject("MAP_1" & (CInt(CODE) + 1).ToString("00")), CARTE)
                         End If
                     End If
@@ -341,7 +340,7 @@ Partial Public Structure IMPRESSION
             Case MEP.SEANCE_SOUSTITRE
                 y = LIGNE(E_, y, 80, e, 0)
             Case MEP.SEANCE_ELEMENT_SIMPLE, MEP.SEANCE_ELEMENTS_MULTIPLES
-                For i As Integer = 0 To CType(E_, Array).Length - 1
+                For i As Integer = 0 To E_.Length - 1
                     y = LIGNE(E_(i), y, 80, e, If(i Mod 2 = 0, 3, 1))
                 Next
             Case MEP.PARCOURS
