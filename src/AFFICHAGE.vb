@@ -687,25 +687,23 @@ Public Structure AFFICHAGE
             ' level adds 30 px, so level 3 is 90 px and level 5 is 150 px.
             emp_panel.Size = New Size(CInt(niv * ((emp_label.Width + 2) / 5)), emp_panel.Height)
             emp_panel.BackColor = col 'determiner la coloration du bandeau d'information
+            Dim ancienne_police As Font = emp_label.Font
             ' "Aucune saisie" appears only when the name is empty and no criterion is met. An
             ' unnamed sequence with any criterion met shows "Séquence non nommée" instead.
             If Form1.DATA_SEQUENCE(k, 0) = "" And percent = 0 Then 'mise à jour de l'information en fonction de la valeur trouvée
                 emp_label.Text = "Aucune saisie" & vbCrLf & "sur cette séquence"
                 ' A new Font is built on each refresh. It keeps the current family and size and
                 ' only switches the style between italic and bold.
-                Dim ancienne_police As Font = emp_label.Font
                 emp_label.Font = New Font(emp_label.Font.FontFamily, emp_label.Font.Size, FontStyle.Italic)
-                If emp_label.Parent IsNot Nothing AndAlso ancienne_police IsNot emp_label.Parent.Font Then ancienne_police.Dispose()
             Else
                 If Form1.DATA_SEQUENCE(k, 0) <> "" Then
                     emp_label.Text = Form1.DATA_SEQUENCE(k, 0)
                 Else
                     emp_label.Text = "Séquence non nommée"
                 End If
-                Dim ancienne_police As Font = emp_label.Font
                 emp_label.Font = New Font(emp_label.Font.FontFamily, emp_label.Font.Size, FontStyle.Bold)
-                If emp_label.Parent IsNot Nothing AndAlso ancienne_police IsNot emp_label.Parent.Font Then ancienne_police.Dispose()
             End If
+            If emp_label.Parent IsNot Nothing AndAlso ancienne_police IsNot emp_label.Parent.Font Then ancienne_police.Dispose()
         Next
     End Sub
 #End Region
