@@ -401,10 +401,11 @@ Partial Public Class Form3
             Dim PIXEL_PAR_AN As Decimal = 4.78571428571429D
             '.. TIMELINE ..
             GRP_2_01T.Text = "Année de création : " & Form1.DATA_SEQUENCE(ID_SEQUENCE, 34).ToString : GRP_2_01.Location = New Point(33 + (DEG0 * PIXEL_PAR_AN), GRP_2_01.Location.Y)
+            GRP_2_02T.Text = "" : GRP_2_02.Width = 0
             If Form1.DATA_SEQUENCE(ID_SEQUENCE, 37) <> "" Then
                 TXT = "Courant musical : " & Form1.DATA_SEQUENCE(ID_SEQUENCE, 37).ToString
-                ' When start and end years are equal, the bar's location and width are not touched
-                ' and stay as they were. Only the caption is rebuilt.
+                ' When start and end years are equal, the bar keeps the zero width set above. Only
+                ' the caption is built.
                 If DEG1 <> DEG2 Then
                     TXT = TXT & " (" & Form1.DATA_SEQUENCE(ID_SEQUENCE, 35).ToString & " - " & Form1.DATA_SEQUENCE(ID_SEQUENCE, 36).ToString & ")"
                     GRP_2_02.Location = New Point(36 + (DEG1 * PIXEL_PAR_AN), GRP_2_02.Location.Y)
@@ -418,15 +419,14 @@ Partial Public Class Form3
         '--------------------------------------------------------------------------------------------------------
         'GRP_3_LB
         If Form1.DATA_SEQUENCE(ID_SEQUENCE, 26) = True Then              '---' MUSIQUE DU MONDE
-            TEXTE = ""
+            TEXTE = "" : GRP_3_CARTE.Image = Nothing
             Dim TER() As String
             ' Field 39 holds region codes separated by "¤". Without a separator the whole value is
             ' one code. Split always returns at least one element, so emptiness is judged on
             ' TER(0).
             If Form1.DATA_SEQUENCE(ID_SEQUENCE, 39).ToString.Contains("¤") Then TER = Form1.DATA_SEQUENCE(ID_SEQUENCE, 39).ToString.Split("¤"c) Else ReDim TER(0) : TER(0) = Form1.DATA_SEQUENCE(ID_SEQUENCE, 39).ToString
             If TER.Length > 0 Then
-                ' An empty first code skips the drawing, so GRP_3_CARTE keeps whatever image it
-                ' already had.
+                ' An empty first code skips the drawing, so GRP_3_CARTE stays blank.
                 If TER(0) <> "" Then
                     ' The bitmap is 2 pixels smaller each way than the picture box, leaving room
                     ' for its one-pixel FixedSingle border on every side.
@@ -498,11 +498,11 @@ Partial Public Class Form3
             '******************************************************************************************************************
             Dim T3 As Integer = FORMAT_STRING(GRP_3_LB, TEXTE, GRP_3_LB.Location.Y) : GRP_3_LB.Size = New Size(GRP_3_LB.Width, GRP_3_LB.Height)
             ' T3 is the text's bottom edge inside GRP_3, and the text starts at y 21. The text
-            ' height is compared with the map's bottom edge (21 + 166 = 187). The panel grows to
-            ' fit the text only when the text is taller.
-            If (T3 - GRP_3_LB.Location.Y) > GRP_3_CARTE.Location.Y + GRP_3_CARTE.Height Then
+            ' height is compared with the map's height (166). The panel grows to fit the text, and
+            ' the map is centred beside it, only when the text is taller.
+            If (T3 - GRP_3_LB.Location.Y) > GRP_3_CARTE.Height Then
                 GRP_3.Height = T3
-                GRP_3_CARTE.Location = New Point(GRP_3_CARTE.Location.X, GRP_3_LB.Location.Y + ((T3 - GRP_3.Location.Y - GRP_3_CARTE.Height) / 2))
+                GRP_3_CARTE.Location = New Point(GRP_3_CARTE.Location.X, GRP_3_LB.Location.Y + ((T3 - GRP_3_LB.Location.Y - GRP_3_CARTE.Height) / 2))
             Else
                 ' When the text fits, the panel ends at the map's bottom edge (187) and the map's
                 ' top lines up with the text's top.

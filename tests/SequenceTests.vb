@@ -136,6 +136,25 @@ Public Class SequenceTests
     End Sub
 
     <Fact>
+    Public Sub La_vue_rapide_garde_la_liste_des_regions_et_la_carte_dans_leur_cadre()
+        Ui.Run(Sub()
+                   Dim f = Ui.NouveauParcours()
+                   f.DATA_SEQUENCE(8, 26) = True
+                   f.DATA_SEQUENCE(8, 38) = False
+                   ' Around the map's height (166): a list just shorter, just taller, and taller.
+                   For n As Integer = 8 To 11
+                       f.DATA_SEQUENCE(8, 39) = String.Join("¤", Linq.Enumerable.Range(0, n))
+                       Ui.Clic(New EMC.CIBLAGE().ID_to_FEUILLET_LB(8))
+                       Ui.Clic(f.PNL_01_MENU_BT3)
+                       Dim vue = EMC.My.MyProject.Forms.Form3
+                       Assert.True(vue.GRP_3_LB.Bottom <= vue.GRP_3.Height, n & " régions : le texte dépasse")
+                       Assert.True(vue.GRP_3_CARTE.Bottom <= vue.GRP_3.Height, n & " régions : la carte dépasse")
+                       vue.Close()
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Un_vocabulaire_vide_se_rouvre_et_accueille_un_nouveau_mot()
         Ui.Run(Sub()
                    Dim f = Ui.NouveauParcours()
